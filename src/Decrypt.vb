@@ -1,7 +1,7 @@
 Public Class Decrypt
 
     Public Function DE_Crypt(ByVal Str2Decr As String) As String
-        Dim loc_dist As String = ""
+        Dim Decrypted As String = ""
         Dim ByteCode As Integer = 0
         Dim TmpChar As String = ""
         Dim Crlen As Integer = Len(Str2Decr)
@@ -13,9 +13,9 @@ Public Class Decrypt
             If Not ByteCode > 95 Then ByteCode = ByteCode + 255
             ByteCode = ByteCode - (95 + i)
             TmpChar = Chr(ByteCode)
-            loc_dist = loc_dist & TmpChar
+            Decrypted = Decrypted & TmpChar
         Next
-        DE_Crypt = loc_dist
+        DE_Crypt = Decrypted
     End Function
 
 End Class
